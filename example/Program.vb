@@ -11,8 +11,9 @@ Module Program
         Dim serializer As New XmlSerializer(GetType(T))
         Dim writer As New StringWriter()
         serializer.Serialize(writer, value)
-        Console.WriteLine(writer.ToString())
-        Dim read = serializer.Deserialize(New StringReader(writer.ToString()))
+        Dim xml = writer.ToString()
+        Console.WriteLine(xml)
+        Dim read = serializer.Deserialize(New StringReader(xml))
         Console.WriteLine("Read back: " & GetType(T).Name & "." & read.ToString())
         Console.WriteLine()
     End Sub
