@@ -242,7 +242,7 @@ End Enum
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "2.0.50727.3038")> _
 <System.SerializableAttribute(), _
- System.Xml.Serialization.XmlType([Namespace]:="www.sat.gob.mx/esquemas/ContabilidadE/1_3/CatalogosParaEsqContE")> _
+ System.Xml.Serialization.XmlType([Namespace]:="http://www.sat.gob.mx/esquemas/ContabilidadE/1_3/CatalogosParaEsqContE")> _
 Public Enum c_Banco
     
     <XmlEnum("002")> _

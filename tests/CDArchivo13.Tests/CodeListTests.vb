@@ -45,6 +45,12 @@ Public Class CodeListTests
     Public Sub BankCodesKeepTheirLeadingZeros()
         AssertCode(c_Banco.Item002, "002")
         AssertCode(c_Banco.Item670, "670")
+        ' A typed bank code names the catalog schema's namespace, the one c_CodAgrup also has.
+        Dim typed = "<v xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:c=""http://www.sat.gob.mx/esquemas/ContabilidadE/1_3/CatalogosParaEsqContE"" xsi:type=""c:c_Banco"">002</v>"
+        Using reader As New StringReader(typed)
+            Dim objectSerializer As New XmlSerializer(GetType(Object), Nothing, {GetType(c_Banco)}, New XmlRootAttribute("v"), Nothing)
+            Assert.Equal(Of Object)(c_Banco.Item002, objectSerializer.Deserialize(reader))
+        End Using
     End Sub
 
     <Fact>
